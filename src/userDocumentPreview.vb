@@ -1,0 +1,6 @@
+''' <summary>
+''' Friend here sets access for both partial parts; the designer part declares none.
+''' </summary>
+Friend Class userDocumentPreview
+
+End Class
