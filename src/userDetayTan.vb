@@ -111,7 +111,7 @@ Public Class userDetayTan
             If dt.Rows.Count <> 0 Then
                 ' The first heading's length limits every row. When there are no headings, the
                 ' previous limit stays.
-                txtDetay.MaxLength = dt(0).Item("BASACIKBOY").ToString.Trim
+                txtDetay.MaxLength = dt.Rows(0).Item("BASACIKBOY").ToString.Trim
             End If
             GridControlDetay.DataSource = dt
             If BaglantiNesnesi.State = ConnectionState.Open Then

@@ -84,6 +84,17 @@ Partial Public Class userDocument
         End If
         GridView1.ShowFindPanel()
     End Sub
+    ''' <summary>Empties the list and the file details panel, which the designer fills with sample text.</summary>
+    Private Sub Temizle()
+        Dt.Rows.Clear()
+        For Each bilgi As Control In {InfoName, InfoSize, InfoUzanti, InfoOlusturmaZamani, InfoDuzenlenmeZamani, InfoUretici, InfoVersion, InfoUrun, InfoTelifHakki, InfoOzgun, InfoYol, InfoKonum}
+            bilgi.Text = ""
+        Next
+        chkReadOnly.Checked = False
+        chkArsiv.Checked = False
+        PictureEdit1.Image = Nothing
+    End Sub
+
     Dim Path As String
     Dim Dt As New DataTable
     Dim Msg As New Obredex.Editors.Messages(Islemler.ApplicationName)
@@ -146,6 +157,53 @@ Partial Public Class userDocument
 
     End Sub
 
+
+    Private Sub FileSystemWatcher1_Changed(sender As Object, e As FileSystemEventArgs) Handles FileSystemWatcher1.Created, FileSystemWatcher1.Deleted
+        TumunuListele()
+    End Sub
+
+    ''' <summary>
+    ''' A folder row opens that folder in this control; a file row opens the file with the system's
+    ''' program.
+    ''' </summary>
+    Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs) Handles GridControl1.DoubleClick
+        Try
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
+            If CBool(GridView1.GetFocusedRowCellValue("Klasor")) Then
+                Getir(GridView1.GetFocusedRowCellValue("fullname").ToString)
+            Else
+                Process.Start(GridView1.GetFocusedRowCellValue("fullname").ToString)
+            End If
+        Catch ex As Exception
+            Msg.Hata(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Goes one folder up while below the first path kept in the Tag; from anywhere else it goes back
+    ''' to that first path.
+    ''' </summary>
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
+        Try
+            Dim ilk As String = System.IO.Path.GetFullPath(SimpleButton1.Tag.ToString).TrimEnd(System.IO.Path.DirectorySeparatorChar)
+            Dim simdiki As String = System.IO.Path.GetFullPath(Path).TrimEnd(System.IO.Path.DirectorySeparatorChar)
+            If simdiki.StartsWith(ilk & System.IO.Path.DirectorySeparatorChar) Then
+                Getir(Directory.GetParent(simdiki).FullName)
+            Else
+                Getir(ilk)
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>Opens the shown folder with the system's file browser.</summary>
+    Private Sub txtPath_DoubleClick(sender As Object, e As EventArgs) Handles txtPath.DoubleClick
+        Try
+            Process.Start(Path)
+        Catch ex As Exception
+            Msg.Hata(ex)
+        End Try
+    End Sub
 
     Dim _dosyaYuklemeDevamEdiyor As Boolean = False
     Public Sub FolderList(ByVal FolderPath As String)

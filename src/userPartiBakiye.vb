@@ -16,7 +16,7 @@ Public Class userPartiBakiye
     End Sub
     Private Function GetData(Kod As String) As DataTable
         Try
-            Return GetData(Kod, Tfoncommon.Islemler.SirketName)
+            Return GetData(Kod, Islemler.SirketName)
         Catch ex As Exception
             Throw ex
         End Try
