@@ -1,0 +1,108 @@
+Imports System.Data.SqlClient
+Imports System.Globalization
+Imports System.Reflection
+Imports ObredexCommon
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the ERP does at login (fills Islemler), and the test's hands: showing a control on a form,
+''' pumping messages, answering a modal dialog, double clicks, and test data through SqlClient.
+''' </summary>
+Public Module Ortam
+    Public ReadOnly BaglantiCumlesi As String =
+        If(Environment.GetEnvironmentVariable("IXVA_SQL"), "Data Source=127.0.0.1,1433;Initial Catalog=IXVA;User ID=sa;Password=test")
+
+    Public Sub Giris(Optional admin As Integer = 0, Optional yetkiKod As String = "", Optional kulKod As String = "TEST")
+        Threading.Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        Islemler.Command = New SqlCommand("", New SqlConnection(BaglantiCumlesi))
+        Islemler.SirketName = "IXVA"
+        Islemler.LayoutPath = Path.Combine(Path.GetTempPath(), "ixva-layouts")
+        Islemler.KulKod = kulKod
+        Islemler.KulInfo = New Islemler.Kullanici With {.KULADMIN = admin, .KULYETKIKOD = yetkiKod}
+        Islemler.ApplicationName = "IxvaVia Test"
+    End Sub
+
+    ''' <summary>Shows the control filling a new form.</summary>
+    Public Function Goster(kontrol As Control) As Form
+        Dim form As New Form With {.Size = New Size(1000, 600)}
+        kontrol.Dock = DockStyle.Fill
+        form.Controls.Add(kontrol)
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ''' <summary>Pumps messages until the condition holds or the time is up.</summary>
+    Public Function Bekle(kosul As Func(Of Boolean), Optional ms As Integer = 5000) As Boolean
+        Dim sure = Stopwatch.StartNew
+        Do Until kosul()
+            If sure.ElapsedMilliseconds > ms Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>Answers the next form of type T that the code under test shows modally.</summary>
+    Public Sub Yanitla(Of T As Form)(yanit As Action(Of T))
+        Dim zamanlayici As New Timer With {.Interval = 50}
+        AddHandler zamanlayici.Tick,
+            Sub()
+                Dim form = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
+                If form Is Nothing Then Exit Sub
+                zamanlayici.Stop()
+                yanit(form)
+            End Sub
+        zamanlayici.Start()
+    End Sub
+
+    ''' <summary>The control's DoubleClick, as the user's double click raises it.</summary>
+    Public Sub CiftTikla(kontrol As Control)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kontrol, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The text the grid shows in the row's cell of that field.</summary>
+    Public Function Gosterilen(grid As DevExpress.XtraGrid.GridControl, satir As Integer, alan As String) As String
+        Dim liste = grid.InnerGrid
+        Dim kolon = liste.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.DataPropertyName = alan)
+        Return liste.Rows(satir).Cells(kolon.Index).FormattedValue.ToString
+    End Function
+
+    Public Function Bul(Of T As Control)(kap As Control, Optional ad As String = Nothing) As T
+        Return Alt(kap).OfType(Of T).First(Function(c) ad Is Nothing OrElse c.Name = ad)
+    End Function
+
+    Private Iterator Function Alt(kap As Control) As IEnumerable(Of Control)
+        For Each c As Control In kap.Controls
+            Yield c
+            For Each a In Alt(c)
+                Yield a
+            Next
+        Next
+    End Function
+
+    ''' <summary>Runs SQL through SqlClient; the values go in as @p0, @p1, ...</summary>
+    Public Sub Sql(metin As String, ParamArray degerler() As Object)
+        Using cn As New SqlConnection(BaglantiCumlesi), command = Komut(metin, cn, degerler)
+            cn.Open()
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Function Tablo(metin As String, ParamArray degerler() As Object) As DataTable
+        Dim dt As New DataTable
+        Using cn As New SqlConnection(BaglantiCumlesi), adp As New SqlDataAdapter(Komut(metin, cn, degerler))
+            adp.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
+    Private Function Komut(metin As String, cn As SqlConnection, degerler() As Object) As SqlCommand
+        Dim command As New SqlCommand(metin, cn)
+        For i = 0 To degerler.Length - 1
+            command.Parameters.AddWithValue("@p" & i, degerler(i))
+        Next
+        Return command
+    End Function
+End Module
