@@ -75,7 +75,7 @@ Public Class OkumaTests
         Assert.Equal(0, c.GridViewCariBakiye.DataRowCount)
     End Sub
 
-    Private Shared Sub Basliklar()
+    Friend Shared Sub Basliklar()
         Sql("DELETE FROM BASLIKTAN")
         Sql("DELETE FROM ACIKLAMALAR WHERE ACIKKOD = 'STK1'")
         Sql("INSERT INTO BASLIKTAN(BASKOD, BASACIKBOY, BASITEMNO, BASMODUL, BASKONU) VALUES " &

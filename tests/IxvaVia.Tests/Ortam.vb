@@ -17,7 +17,7 @@ Public Module Ortam
         Threading.Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
         Islemler.Command = New SqlCommand("", New SqlConnection(BaglantiCumlesi))
         Islemler.SirketName = "IXVA"
-        Islemler.LayoutPath = Path.Combine(Path.GetTempPath(), "ixva-layouts")
+        Islemler.LayoutPath = Path.Combine(Path.GetTempPath(), "ixva-layouts-" & Process.GetCurrentProcess.Id)
         Islemler.KulKod = kulKod
         Islemler.KulInfo = New Islemler.Kullanici With {.KULADMIN = admin, .KULYETKIKOD = yetkiKod}
         Islemler.ApplicationName = "IxvaVia Test"
@@ -45,11 +45,11 @@ Public Module Ortam
     End Function
 
     ''' <summary>Answers the next form of type T that the code under test shows modally.</summary>
-    Public Sub Yanitla(Of T As Form)(yanit As Action(Of T))
+    Public Sub Yanitla(Of T As Form)(yanit As Action(Of T), Optional kosul As Func(Of T, Boolean) = Nothing)
         Dim zamanlayici As New Timer With {.Interval = 50}
         AddHandler zamanlayici.Tick,
             Sub()
-                Dim form = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
+                Dim form = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible AndAlso (kosul Is Nothing OrElse kosul(f)))
                 If form Is Nothing Then Exit Sub
                 zamanlayici.Stop()
                 yanit(form)
@@ -67,6 +67,24 @@ Public Module Ortam
         Dim liste = grid.InnerGrid
         Dim kolon = liste.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.DataPropertyName = alan)
         Return liste.Rows(satir).Cells(kolon.Index).FormattedValue.ToString
+    End Function
+
+    ''' <summary>A double click on the row's cell of that field, the gesture that presses a button editor.</summary>
+    Public Sub CiftTikla(grid As DevExpress.XtraGrid.GridControl, satir As Integer, alan As String)
+        Dim liste = grid.InnerGrid
+        Dim kolon = liste.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.DataPropertyName = alan)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(liste, {New DataGridViewCellEventArgs(kolon.Index, satir)})
+    End Sub
+
+    ''' <summary>Closes the next message box titled with the application name; the result says whether one came.</summary>
+    Public Function MesajKutusu() As Func(Of Boolean)
+        Dim geldi = False
+        Yanitla(Of Form)(Sub(f)
+                             geldi = True
+                             f.Close()
+                         End Sub, Function(f) f.Text = Islemler.ApplicationName)
+        Return Function() geldi
     End Function
 
     Public Function Bul(Of T As Control)(kap As Control, Optional ad As String = Nothing) As T
