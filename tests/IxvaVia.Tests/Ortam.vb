@@ -64,18 +64,19 @@ Public Module Ortam
 
     ''' <summary>The text the grid shows in the row's cell of that field.</summary>
     Public Function Gosterilen(grid As DevExpress.XtraGrid.GridControl, satir As Integer, alan As String) As String
-        Dim liste = grid.InnerGrid
-        Dim kolon = liste.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.DataPropertyName = alan)
-        Return liste.Rows(satir).Cells(kolon.Index).FormattedValue.ToString
+        Return grid.InnerGrid.Rows(satir).Cells(Kolon(grid, alan)).FormattedValue.ToString
     End Function
 
     ''' <summary>A double click on the row's cell of that field, the gesture that presses a button editor.</summary>
     Public Sub CiftTikla(grid As DevExpress.XtraGrid.GridControl, satir As Integer, alan As String)
-        Dim liste = grid.InnerGrid
-        Dim kolon = liste.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.DataPropertyName = alan)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(liste, {New DataGridViewCellEventArgs(kolon.Index, satir)})
+            Invoke(grid.InnerGrid, {New DataGridViewCellEventArgs(Kolon(grid, alan), satir)})
     End Sub
+
+    ''' <summary>The index of the grid's shown column of that field.</summary>
+    Private Function Kolon(grid As DevExpress.XtraGrid.GridControl, alan As String) As Integer
+        Return grid.InnerGrid.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.DataPropertyName = alan).Index
+    End Function
 
     ''' <summary>Closes the next message box titled with the application name; the result says whether one came.</summary>
     Public Function MesajKutusu() As Func(Of Boolean)
