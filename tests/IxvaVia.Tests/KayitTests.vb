@@ -6,12 +6,9 @@ Imports ObredexMuhasebeForms
 
 ''' <summary>The jobs that save, the dialogs the controls open, and per-user grid layouts.</summary>
 Public Class KayitTests
-    Implements IDisposable
-
-    Private Form As Form
+    Inherits FormluTest
 
     Public Sub New()
-        Giris()
         Sql("DELETE FROM FINPLANKAT")
         Sql("INSERT INTO FINPLANKAT(PLANKATID, PLANKATADI) VALUES (1, 'Kira'), (2, 'Maaş')")
         Sql("DELETE FROM DOVIZKOD")
@@ -19,11 +16,6 @@ Public Class KayitTests
         Sql("DELETE FROM DOVIZTUR")
         Sql("INSERT INTO DOVIZTUR(DOVTURKOD, DOVTURADI) VALUES ('A', 'Alış'), ('S', 'Satış')")
     End Sub
-
-    Private Function Ac(Of T As Control)(kontrol As T) As T
-        Form = Goster(kontrol)
-        Return kontrol
-    End Function
 
     ''' <summary>Runs the save on an open connection of the caller's, as the host does.</summary>
     Private Shared Sub Kaydet(kayit As Action(Of SqlCommand))
@@ -202,9 +194,5 @@ Public Class KayitTests
         Form.Close()
         Giris(kulKod:="LAYOUT-B-" & Guid.NewGuid.ToString("N"))
         Assert.Equal(varsayilan, kolonlar(Ac(New obredexSatinalmaAktiviteList)))
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Form?.Close()
     End Sub
 End Class

@@ -3,18 +3,7 @@ Imports ObredexCommon.Obredex.Enums
 
 ''' <summary>The jobs that read the company database, through the SQL Server stand-in.</summary>
 Public Class OkumaTests
-    Implements IDisposable
-
-    Private Form As Form
-
-    Public Sub New()
-        Giris()
-    End Sub
-
-    Private Function Ac(Of T As Control)(kontrol As T) As T
-        Form = Goster(kontrol)
-        Return kontrol
-    End Function
+    Inherits FormluTest
 
     Private Shared Function Hucre(view As DevExpress.XtraGrid.Views.Grid.GridView, satir As Integer, alan As String) As String
         Return view.GetRowCellValue(satir, alan).ToString
@@ -185,9 +174,5 @@ Public Class OkumaTests
         AddHandler c.GridDoubleClick, Sub(s, e) gonderen = s
         CiftTikla(c.GridControl1)
         Assert.Same(c.GridControl1, gonderen)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Form?.Close()
     End Sub
 End Class

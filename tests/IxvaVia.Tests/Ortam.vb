@@ -125,3 +125,23 @@ Public Module Ortam
         Return command
     End Function
 End Module
+
+''' <summary>A test class that logs in first and shows its control on a form, which closes after each test.</summary>
+Public MustInherit Class FormluTest
+    Implements IDisposable
+
+    Protected Form As Form
+
+    Protected Sub New()
+        Giris()
+    End Sub
+
+    Protected Function Ac(Of T As Control)(kontrol As T) As T
+        Form = Goster(kontrol)
+        Return kontrol
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Form?.Close()
+    End Sub
+End Class
