@@ -88,35 +88,36 @@ Public Class userDetayTan
     Public Sub Doldur(_modul As Obredex.Enums.Moduller, _refno As Integer, _kod As String)
 
         Try
-            Dim BaglantiNesnesi As New SqlConnection(Islemler.Command.Connection.ConnectionString)
-            If BaglantiNesnesi.State = ConnectionState.Open Then
-                BaglantiNesnesi.Close()
-            End If
-            BaglantiNesnesi.Open()
+            Using BaglantiNesnesi As New SqlConnection(Islemler.Command.Connection.ConnectionString)
+                If BaglantiNesnesi.State = ConnectionState.Open Then
+                    BaglantiNesnesi.Close()
+                End If
+                BaglantiNesnesi.Open()
 
-            Dim command As New SqlCommand
-            command.Connection = BaglantiNesnesi
-            command.CommandText = "DECLARE @REFNO INT,@KOD VARCHAR(40),@MODUL AS INT" & vbNewLine & _
-            "SET @REFNO= '" & _refno & "'" & vbNewLine & _
-            "SET @KOD= @PKOD " & vbNewLine & _
-            "SET @MODUL= '" & _modul & "'" & vbNewLine & _
-            "SELECT BASKOD ACIKKOD,BASACIKBOY,ISNULL((SELECT ACIKDETAY FROM " & Islemler.SirketName & "..ACIKLAMALAR WITH(NOLOCK) WHERE ACIKMODUL=@MODUL AND ACIKREFNO=@REFNO AND " & vbNewLine & _
-            "ACIKKOD=@KOD AND ACIKITEMNO=BASITEMNO AND ACIKTIP=2),'') ACIKDETAY,BASITEMNO ACIKITEMNO" & vbNewLine & _
-            "FROM " & Islemler.SirketName & "..BASLIKTAN WITH(NOLOCK) WHERE BASLIKTAN.BASMODUL=@MODUL and BASLIKTAN.BASKONU=CASE WHEN @REFNO<>0 THEN '23' ELSE '13' END"
-            command.Parameters.AddWithValue("@PKOD", _kod)
+                Dim command As New SqlCommand
+                command.Connection = BaglantiNesnesi
+                command.CommandText = "DECLARE @REFNO INT,@KOD VARCHAR(40),@MODUL AS INT" & vbNewLine & _
+                "SET @REFNO= '" & _refno & "'" & vbNewLine & _
+                "SET @KOD= @PKOD " & vbNewLine & _
+                "SET @MODUL= '" & _modul & "'" & vbNewLine & _
+                "SELECT BASKOD ACIKKOD,BASACIKBOY,ISNULL((SELECT ACIKDETAY FROM " & Islemler.SirketName & "..ACIKLAMALAR WITH(NOLOCK) WHERE ACIKMODUL=@MODUL AND ACIKREFNO=@REFNO AND " & vbNewLine & _
+                "ACIKKOD=@KOD AND ACIKITEMNO=BASITEMNO AND ACIKTIP=2),'') ACIKDETAY,BASITEMNO ACIKITEMNO" & vbNewLine & _
+                "FROM " & Islemler.SirketName & "..BASLIKTAN WITH(NOLOCK) WHERE BASLIKTAN.BASMODUL=@MODUL and BASLIKTAN.BASKONU=CASE WHEN @REFNO<>0 THEN '23' ELSE '13' END"
+                command.Parameters.AddWithValue("@PKOD", _kod)
 
-            Dim dt As New DataTable
-            Dim adp As New SqlDataAdapter(command)
-            adp.Fill(dt)
-            If dt.Rows.Count <> 0 Then
-                ' The first heading's length limits every row. When there are no headings, the
-                ' previous limit stays.
-                txtDetay.MaxLength = dt.Rows(0).Item("BASACIKBOY").ToString.Trim
-            End If
-            GridControlDetay.DataSource = dt
-            If BaglantiNesnesi.State = ConnectionState.Open Then
-                BaglantiNesnesi.Close()
-            End If
+                Dim dt As New DataTable
+                Dim adp As New SqlDataAdapter(command)
+                adp.Fill(dt)
+                If dt.Rows.Count <> 0 Then
+                    ' The first heading's length limits every row. When there are no headings, the
+                    ' previous limit stays.
+                    txtDetay.MaxLength = dt.Rows(0).Item("BASACIKBOY").ToString.Trim
+                End If
+                GridControlDetay.DataSource = dt
+                If BaglantiNesnesi.State = ConnectionState.Open Then
+                    BaglantiNesnesi.Close()
+                End If
+            End Using
         Catch ex As Exception
 
             msg.Hata(ex)

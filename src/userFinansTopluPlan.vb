@@ -29,25 +29,27 @@ Public Class userFinansTopluPlan
     End Sub
 
     Private Sub userFinansTopluPlan_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' If loading fails the error is ignored. The lookup stays empty, and categories show as
+        ' If loading fails the error is shown. The lookup stays empty, and categories show as
         ' blank text.
         Try
-            Dim cnCategoryTable = New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
-            If cnCategoryTable.State = ConnectionState.Open Then cnCategoryTable.Close()
-            cnCategoryTable.Open()
-            Dim cmdCategoryTable As SqlCommand = New SqlCommand
-            cmdCategoryTable.Connection = cnCategoryTable
-            ' The category list feeds the lookup editor. FINPLNKATEGORI stores PLANKATID, and the
-            ' grid shows PLANKATADI.
-            cmdCategoryTable.CommandText = "select * from FINPLANKAT with(nolock) ORDER BY PLANKATID"
-            Dim sdaCategoryTable As SqlDataAdapter = New SqlDataAdapter(cmdCategoryTable)
-            Dim dtCategoryTable As New DataTable
-            sdaCategoryTable.Fill(dtCategoryTable)
-            If cnCategoryTable.State = ConnectionState.Open Then cnCategoryTable.Close()
-            lookKategori.DataSource = dtCategoryTable
-            lookKategori.ValueMember = "PLANKATID"
-            lookKategori.DisplayMember = "PLANKATADI"
+            Using cnCategoryTable = New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+                If cnCategoryTable.State = ConnectionState.Open Then cnCategoryTable.Close()
+                cnCategoryTable.Open()
+                Dim cmdCategoryTable As SqlCommand = New SqlCommand
+                cmdCategoryTable.Connection = cnCategoryTable
+                ' The category list feeds the lookup editor. FINPLNKATEGORI stores PLANKATID, and the
+                ' grid shows PLANKATADI.
+                cmdCategoryTable.CommandText = "select * from FINPLANKAT with(nolock) ORDER BY PLANKATID"
+                Dim sdaCategoryTable As SqlDataAdapter = New SqlDataAdapter(cmdCategoryTable)
+                Dim dtCategoryTable As New DataTable
+                sdaCategoryTable.Fill(dtCategoryTable)
+                If cnCategoryTable.State = ConnectionState.Open Then cnCategoryTable.Close()
+                lookKategori.DataSource = dtCategoryTable
+                lookKategori.ValueMember = "PLANKATID"
+                lookKategori.DisplayMember = "PLANKATADI"
+            End Using
         Catch ex As Exception
+            Msg.Hata(ex)
         End Try
 
         Try
@@ -64,8 +66,8 @@ Public Class userFinansTopluPlan
     Public Sub yenitopluplan()
         Try
             Dim cnFilterGrid = New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
-            ' If the schema query fails, the error is ignored and the loop below still runs
-            ' against the current data source.
+            ' If the schema query fails, the error is shown and the grid is emptied, so no rows
+            ' of an earlier plan stay to be saved under the new source.
             Try
                 If cnFilterGrid.State = ConnectionState.Open Then cnFilterGrid.Close()
                 cnFilterGrid.Open()
@@ -79,6 +81,11 @@ Public Class userFinansTopluPlan
                 sdaFilterGrid.Fill(dtFilterGrid)
                 GridControl1.DataSource = dtFilterGrid
             Catch ex As Exception
+                GridControl1.DataSource = Nothing
+                Msg.Hata(ex)
+                Exit Sub
+            Finally
+                cnFilterGrid.Close()
             End Try
 
             ' 0 To 50 adds 51 empty rows for input.
@@ -239,28 +246,31 @@ Public Class userFinansTopluPlan
                 End Try
             End If
             Msg.Hata(ex)
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
 
     Public Sub eskitopluplan(kaynakrefno As Integer, kaynakmodul As ObredexCommon.Obredex.Enums.Moduller)
         Try
 
-            Dim cn = New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
-            If cn.State = ConnectionState.Open Then cn.Close()
-            cn.Open()
-            Dim cmd As SqlCommand = New SqlCommand
-            cmd.Connection = cn
-            ' Existing rows for this source and module are loaded in FINPLNID order. Kaydet
-            ' deletes and re-inserts them on save, so their ids are not kept.
-            cmd.CommandText = "SELECT * FROM " & ObredexCommon.Islemler.SirketName & "..FINPLN WITH(NOLOCK) WHERE FINPLNKAYNAKID=@kaynakid AND FINPLNKAYNAK=@kaynakmodul ORDER BY FINPLNID"
-            cmd.Parameters.AddWithValue("@kaynakid", CStr(kaynakrefno))
-            cmd.Parameters.AddWithValue("@kaynakmodul", CStr(CInt(kaynakmodul)))
-            Dim sda As SqlDataAdapter = New SqlDataAdapter(cmd)
-            Dim dt As New DataTable
-            sda.Fill(dt)
+            Using cn = New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+                If cn.State = ConnectionState.Open Then cn.Close()
+                cn.Open()
+                Dim cmd As SqlCommand = New SqlCommand
+                cmd.Connection = cn
+                ' Existing rows for this source and module are loaded in FINPLNID order. Kaydet
+                ' deletes and re-inserts them on save, so their ids are not kept.
+                cmd.CommandText = "SELECT * FROM " & ObredexCommon.Islemler.SirketName & "..FINPLN WITH(NOLOCK) WHERE FINPLNKAYNAKID=@kaynakid AND FINPLNKAYNAK=@kaynakmodul ORDER BY FINPLNID"
+                cmd.Parameters.AddWithValue("@kaynakid", CStr(kaynakrefno))
+                cmd.Parameters.AddWithValue("@kaynakmodul", CStr(CInt(kaynakmodul)))
+                Dim sda As SqlDataAdapter = New SqlDataAdapter(cmd)
+                Dim dt As New DataTable
+                sda.Fill(dt)
 
-            If cn.State = ConnectionState.Open Then cn.Close()
-            GridControl1.DataSource = dt
+                If cn.State = ConnectionState.Open Then cn.Close()
+                GridControl1.DataSource = dt
+            End Using
 
             ' 0 To 25 adds 26 empty rows after the loaded ones.
             For i As Integer = 0 To 25

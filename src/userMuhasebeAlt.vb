@@ -24,44 +24,46 @@ Public Class userMuhasebeAlt
                 TextEdit2.EditValue = 0D
 
             Else
-                Dim baglanti As New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+                Using baglanti As New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
 
-                baglanti.Open()
-                Dim cmd As New SqlCommand("SELECT * FROM MUHHESAP WHERE MUHKOD=@Kod", baglanti)
-                cmd.Parameters.AddWithValue("@Kod", Kod)
+                    baglanti.Open()
+                    Dim cmd As New SqlCommand("SELECT * FROM MUHHESAP WHERE MUHKOD=@Kod", baglanti)
+                    cmd.Parameters.AddWithValue("@Kod", Kod)
 
-                Dim dr As SqlDataReader = cmd.ExecuteReader()
+                    Dim dr As SqlDataReader = cmd.ExecuteReader()
 
-                If dr.Read() Then
+                    If dr.Read() Then
 
-                    TextEdit3.Text = dr("MUHADI1")
-                    ' The first reader has to be closed before the same command runs again on this
-                    ' connection.
-                    dr.Close()
-
-                    ' Balance is total debits minus total credits over the rows with MUHRAKTIP=1,
-                    ' e.g. debits 1500 and credits 400 give 1100. The command's @Kod parameter is
-                    ' reused.
-                    cmd.CommandText = "SELECT SUM(MUHBORC) -SUM(MUHALACAK) BAKIYE FROM  MUHMIZDEGER WHERE MUHKOD=@Kod AND MUHRAKTIP=1"
-                    dr = cmd.ExecuteReader
-
-                    If dr.Read Then
-                        ' When no rows match, SUM returns NULL, ToString gives "", CDec throws,
-                        ' and the Catch leaves the previous balance showing.
-                        TextEdit1.EditValue = CDec(dr("BAKIYE").ToString())
+                        TextEdit3.Text = dr("MUHADI1")
+                        ' The first reader has to be closed before the same command runs again on this
+                        ' connection.
                         dr.Close()
+
+                        ' Balance is total debits minus total credits over the rows with MUHRAKTIP=1,
+                        ' e.g. debits 1500 and credits 400 give 1100. The command's @Kod parameter is
+                        ' reused.
+                        cmd.CommandText = "SELECT SUM(MUHBORC) -SUM(MUHALACAK) BAKIYE FROM  MUHMIZDEGER WHERE MUHKOD=@Kod AND MUHRAKTIP=1"
+                        dr = cmd.ExecuteReader
+
+                        If dr.Read Then
+                            ' When no rows match, SUM returns NULL and the balance shows 0.
+                            TextEdit1.EditValue = If(IsDBNull(dr("BAKIYE")), 0D, CDec(dr("BAKIYE").ToString()))
+                            dr.Close()
+                        Else
+
+
+                            dr.Close()
+
+                        End If
+
+
                     Else
-
-
                         dr.Close()
-
+                        ' No such account: the old name and balance go, and the buttons follow the name.
+                        TextEdit3.Text = ""
+                        TextEdit1.EditValue = 0D
                     End If
-
-
-                Else
-                    dr.Close()
-
-                End If
+                End Using
 
             End If
 

@@ -38,21 +38,22 @@ Public Class userOdemePlan
     Public Sub OdemeGetir()
         Try
 
-            Dim SqlConnection2 As New SqlConnection(Command.Connection.ConnectionString)
-            If SqlConnection2.State = ConnectionState.Open Then
-                SqlConnection2.Close()
-            End If
-            SqlConnection2.Open()
-            Dim SelectCommand2 As New SqlCommand
-            SelectCommand2.Connection = SqlConnection2
-            SelectCommand2.CommandText = "SELECT * FROM " & SirketName & "..FINPLANKAT WITH(NOLOCK)"
-            Dim ds2 As New DataTable
-            Dim da2 As New SqlDataAdapter(SelectCommand2)
-            da2.Fill(ds2)
-            lookOdeme.DataSource = ds2
+            Using SqlConnection2 As New SqlConnection(Command.Connection.ConnectionString)
+                If SqlConnection2.State = ConnectionState.Open Then
+                    SqlConnection2.Close()
+                End If
+                SqlConnection2.Open()
+                Dim SelectCommand2 As New SqlCommand
+                SelectCommand2.Connection = SqlConnection2
+                SelectCommand2.CommandText = "SELECT * FROM " & SirketName & "..FINPLANKAT WITH(NOLOCK)"
+                Dim ds2 As New DataTable
+                Dim da2 As New SqlDataAdapter(SelectCommand2)
+                da2.Fill(ds2)
+                lookOdeme.DataSource = ds2
 
-            lookOdeme.ValueMember = "PLANKATID"
-            lookOdeme.DisplayMember = "PLANKATADI"
+                lookOdeme.ValueMember = "PLANKATID"
+                lookOdeme.DisplayMember = "PLANKATADI"
+            End Using
 
         Catch ex As Exception
             msg.Hata(ex)
@@ -124,23 +125,24 @@ Public Class userOdemePlan
     ''' </summary>
     Public Sub Doldur(ByVal _modul As Enums.Moduller, ByVal _refno As Integer)
         Try
-            Dim SqlConnection1 As New SqlConnection(Command.Connection.ConnectionString)
-            If SqlConnection1.State = ConnectionState.Open Then
-                SqlConnection1.Close()
-            End If
-            SqlConnection1.Open()
-            Dim SelectCommand As New SqlCommand
-            SelectCommand.Connection = SqlConnection1
-            SelectCommand.CommandText = "select * from " & SirketName & "..TODEMEPLAN WHERE ODEMODUL='" & _modul & "' AND ODEKAYNAKREFNO='" & _refno & "'  "
-            Dim ds As New DataTable
-            Dim da As New SqlDataAdapter(SelectCommand)
-            da.Fill(ds)
-            GridControlOdeme.DataSource = ds
+            Using SqlConnection1 As New SqlConnection(Command.Connection.ConnectionString)
+                If SqlConnection1.State = ConnectionState.Open Then
+                    SqlConnection1.Close()
+                End If
+                SqlConnection1.Open()
+                Dim SelectCommand As New SqlCommand
+                SelectCommand.Connection = SqlConnection1
+                SelectCommand.CommandText = "select * from " & SirketName & "..TODEMEPLAN WHERE ODEMODUL='" & _modul & "' AND ODEKAYNAKREFNO='" & _refno & "'  "
+                Dim ds As New DataTable
+                Dim da As New SqlDataAdapter(SelectCommand)
+                da.Fill(ds)
+                GridControlOdeme.DataSource = ds
 
 
-            If SqlConnection1.State = ConnectionState.Open Then
-                SqlConnection1.Close()
-            End If
+                If SqlConnection1.State = ConnectionState.Open Then
+                    SqlConnection1.Close()
+                End If
+            End Using
             ' These fifty blank rows give the user lines to type into. Kaydet drops any that are
             ' left without a payment type.
             For x = 1 To 50
