@@ -65,7 +65,7 @@ Public Class userStokHareket
         Obredex.Editors.HaneBoy.Column(colSTKHARISKYTUT1, Islemler.HaneBoy.Fiyat, Obredex.Editors.HaneBoy.ButtonType.None)
 
         Obredex.Editors.HaneBoy.Column(colSTKHARKDVMATRAH, Islemler.HaneBoy.Fiyat, Obredex.Editors.HaneBoy.ButtonType.None)
-        Obredex.Editors.HaneBoy.Column(colSTKHARKDVTUTAR, Islemler.HaneBoy.Fiyat, Obredex.Editors.HaneBoy.ButtonType.None)
+        Obredex.Editors.HaneBoy.Column(colSTKHARKDVTUTAR, Islemler.HaneBoy.Tutar, Obredex.Editors.HaneBoy.ButtonType.None)
         Obredex.Editors.HaneBoy.Column(colSTKHARKDVYUZ, Islemler.HaneBoy.Fiyat, Obredex.Editors.HaneBoy.ButtonType.None)
 
 
@@ -78,10 +78,13 @@ Public Class userStokHareket
     Public Sub YetkiKontrol()
         Try
 
-            Dim cls As New ObredexCommon.Obredex.Yetki.Controls(Islemler.KulInfo.KULYETKIKOD, Islemler.Command)
-
             Dim FiyatGoster As Boolean = False
-            FiyatGoster = cls.Stok(ObredexCommon.Obredex.Yetki.Stok.UrunGenelBilgi_Fiyatlari, False)
+            ' When the right cannot be read, prices stay hidden.
+            Try
+                Dim cls As New ObredexCommon.Obredex.Yetki.Controls(Islemler.KulInfo.KULYETKIKOD, Islemler.Command)
+                FiyatGoster = cls.Stok(ObredexCommon.Obredex.Yetki.Stok.UrunGenelBilgi_Fiyatlari, False)
+            Catch ex As Exception
+            End Try
 
             For Each column As DevExpress.XtraGrid.Columns.GridColumn In GridViewUrunFisKalemListesi.Columns
                 ' Columns with no Tag are never touched, which avoids calling ToString on Nothing.
