@@ -1,6 +1,8 @@
 Imports ObredexCommon
 
 Public Class _ObredexSatAktiviteList
+    Dim Msg As New Obredex.Editors.Messages(Islemler.ApplicationName)
+
     Sub New()
         ' This call is required by the designer.
         InitializeComponent()
@@ -31,7 +33,9 @@ Public Class _ObredexSatAktiviteList
             Islemler.Command.CommandText = "select * FROM SATAKT WITH(NOLOCK) WHERE '" & id & "'=SATAKTREFNO ORDER BY SATAKTTAR ASC"
             DataSource = Obredex.Data.DataFill.Datatable(Islemler.Command)
         Catch ex As Exception
-
+            ' No rows of an earlier record stay on screen.
+            DataSource = ""
+            Msg.Hata(ex)
         End Try
     End Sub
 End Class

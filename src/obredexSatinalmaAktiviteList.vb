@@ -11,6 +11,7 @@ Imports ObredexCommon.Obredex.Editors
 Imports ObredexCommon.Obredex.Satinalma
 
 Public Class obredexSatinalmaAktiviteList
+    Dim Msg As New Messages(ObredexCommon.Islemler.ApplicationName)
 
     Public Sub New()
 
@@ -54,7 +55,9 @@ SATAKTACIKLAMA + case when  SATAKTNEDEN='' then '' else ' - ' + SATAKTNEDEN END 
 FROM SATAKT WITH(NOLOCK) WHERE '" & id & "'=SATAKTREFNO ORDER BY SATAKTTAR ASC"
             grid_aktiviteler.DataSource = DataFill.Datatable(ObredexCommon.Islemler.Command)
         Catch ex As Exception
-
+            ' No rows of an earlier record stay on screen.
+            grid_aktiviteler.DataSource = ""
+            Msg.Hata(ex)
         End Try
     End Sub
 
