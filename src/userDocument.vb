@@ -99,8 +99,8 @@ Partial Public Class userDocument
     Dim Dt As New DataTable
     Dim Msg As New Obredex.Editors.Messages(Islemler.ApplicationName)
     ''' <summary>
-    ''' When Olustur is True, a missing directory is created first. Errors here go to Msg.Hata, but
-    ''' errors inside the single-argument overload are swallowed silently.
+    ''' When Olustur is True, a missing directory is created first. Errors here and in the
+    ''' single-argument overload go to Msg.Hata.
     ''' </summary>
     Public Sub Getir(Fpath As String, Olustur As Boolean)
         Try
@@ -135,6 +135,9 @@ Partial Public Class userDocument
             GridControl1.DataSource = (Dt)
             TumunuListele()
         Catch ex As Exception
+            ' The watcher stops following the folder shown before; the next listing starts it again.
+            FileSystemWatcher1.EnableRaisingEvents = False
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -209,15 +212,18 @@ Partial Public Class userDocument
     Public Sub FolderList(ByVal FolderPath As String)
         Try
             Dim DIO As New IOFolder
-            ' An exception stops the listing but keeps the rows already added, so the grid can
-            ' show a partial folder.
+            ' If the folder cannot be read, no folders are listed. A folder that goes while the
+            ' listing runs is left out, and the others are still listed.
             For Each foundFile As String In Directory.GetDirectories(FolderPath, "*", SearchOption.TopDirectoryOnly).OrderBy(Function(file) file)
-                Dim DirInfo As New DirectoryInfo(foundFile)
-                ' Hidden folders are never listed.
-                If (DirInfo.Attributes And FileAttributes.Hidden) = FileAttributes.Hidden Then Continue For
-                ' Folder rows leave size and extension empty. Klasor set to True is what marks
-                ' them as folders.
-                Dt.Rows.Add(True, My.Resources.folder_32px, DirInfo.Name, DirInfo.FullName, "", DirInfo.CreationTime, DirInfo.LastWriteTime, "")
+                Try
+                    Dim DirInfo As New DirectoryInfo(foundFile)
+                    ' Hidden folders are never listed.
+                    If (DirInfo.Attributes And FileAttributes.Hidden) = FileAttributes.Hidden Then Continue For
+                    ' Folder rows leave size and extension empty. Klasor set to True is what marks
+                    ' them as folders.
+                    Dt.Rows.Add(True, My.Resources.folder_32px, DirInfo.Name, DirInfo.FullName, "", DirInfo.CreationTime, DirInfo.LastWriteTime, "")
+                Catch ex As Exception
+                End Try
             Next
         Catch ex As Exception
         End Try
@@ -227,12 +233,16 @@ Partial Public Class userDocument
         Try
             Dim DIO As New IO
             For Each foundFile As String In Directory.GetFiles(Path, "*", SearchOption.TopDirectoryOnly).OrderBy(Function(file) file)
-                Dim fInfo As New FileInfo(foundFile)
-                If (fInfo.Attributes And FileAttributes.Hidden) = FileAttributes.Hidden Then Continue For
-                ' The size is length divided by 1024, shown with one decimal in the current
-                ' culture. For example, 1536 bytes becomes "1.5 KB" and an empty file becomes "0.0
-                ' KB".
-                Dt.Rows.Add(False, DIO.Dosyabitmap(fInfo.FullName), fInfo.Name, fInfo.FullName, (Math.Round((fInfo.Length / 1024), 1)).ToString("N1") + " KB", fInfo.CreationTime, fInfo.LastWriteTime, fInfo.Extension)
+                ' A file that goes while the listing runs is left out, and the others are still listed.
+                Try
+                    Dim fInfo As New FileInfo(foundFile)
+                    If (fInfo.Attributes And FileAttributes.Hidden) = FileAttributes.Hidden Then Continue For
+                    ' The size is length divided by 1024, shown with one decimal in the current
+                    ' culture. For example, 1536 bytes becomes "1.5 KB" and an empty file becomes "0.0
+                    ' KB".
+                    Dt.Rows.Add(False, DIO.Dosyabitmap(fInfo.FullName), fInfo.Name, fInfo.FullName, (Math.Round((fInfo.Length / 1024), 1)).ToString("N1") + " KB", fInfo.CreationTime, fInfo.LastWriteTime, fInfo.Extension)
+                Catch ex As Exception
+                End Try
             Next
         Catch ex As Exception
         End Try

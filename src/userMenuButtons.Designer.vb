@@ -76,8 +76,8 @@ Partial Class userMenuButtons
         '
         Me.ButtonKaydet.Caption = "Kaydet"
         Me.ButtonKaydet.Id = 0
-        Me.ButtonKaydet.ImageOptions.ImageIndex = 1
-        Me.ButtonKaydet.ImageOptions.LargeImageIndex = 1
+        Me.ButtonKaydet.ImageOptions.ImageIndex = 0
+        Me.ButtonKaydet.ImageOptions.LargeImageIndex = 0
         Me.ButtonKaydet.Name = "ButtonKaydet"
         '
         'ButtonKaydetYeni
