@@ -70,8 +70,10 @@ Public Class KayitTests
     <Fact>
     Public Sub FinansTopluPlan_NewPlanSaves_OldPlanLoads_AndAFailingSaveKeepsTheOldPlan()
         Sql("DELETE FROM FINPLN WHERE FINPLNKAYNAKID = 42")
+        TekBaglanti()
         Dim c = Ac(New userFinansTopluPlan)
         c.yenitopluplan()
+        Assert.True(BaglantiBos())
         Assert.Equal(51, c.GridViewFinansOdemePlan.DataRowCount)
         Assert.True(Bekle(Function() "51".Equals(c.GridControl1.InnerGrid.Rows(50).HeaderCell.Value)))
         Plan(c, 0, "20261215", 100D, 100D, "20261210", "Kira")
@@ -81,6 +83,7 @@ Public Class KayitTests
         c.Kaydet(42, Moduller.Finans, "120.001", "Acme")
         Const Secim = "SELECT FINPLNTOPID, FINPLNVADETAR, FINPLNTUTAR, FINPLNODEMETAR, FINPLNODENDIFLAG, FINPLNKATEGORI, FINPLNKARTKODU, FINPLNKAYNAK FROM FINPLN WHERE FINPLNKAYNAKID = 42 ORDER BY FINPLNID"
         Dim kayitli = Satirlar(Tablo(Secim))
+        Assert.True(BaglantiBos())
         Assert.Equal({"0|12/15/2026 00:00:00|100.0000|12/10/2026 00:00:00|1|2|120.001|5",
                       "42|01/15/2027 00:00:00|100.0000|01/01/1900 00:00:00|0|2|120.001|5"}, kayitli)
 
@@ -92,6 +95,7 @@ Public Class KayitTests
         c.Kaydet(42, Moduller.Finans, "120.001", "Acme")
         Assert.True(kutu())
         Assert.Equal(kayitli, Satirlar(Tablo(Secim)))
+        Assert.True(BaglantiBos())
     End Sub
 
     <Fact>
@@ -115,8 +119,10 @@ Public Class KayitTests
     Public Sub OdemePlan_DoldurAndKaydet_SkipBlankTypes_AndSaveABlankAmountAsZero()
         Sql("DELETE FROM TODEMEPLAN WHERE ODEKAYNAKREFNO = 9")
         Sql("INSERT INTO TODEMEPLAN(ODEKAYNAKREFNO, ODEMODUL, ODETIP, ODETUTAR, ODEDOVKOD, ODEVADETAR, ODEACIKLAMA) VALUES (9, 4, '1', 250, 'TL', '20261220', 'Eski')")
+        TekBaglanti()
         Dim c = Ac(New userOdemePlan)
         c.Doldur(Moduller.Satinalma, 9)
+        Assert.True(BaglantiBos())
         Assert.Equal(1 + 50, c.GridViewOdemePlan.DataRowCount)
         Assert.Equal("Kira", Gosterilen(c.GridControlOdeme, 0, "ODETIP"))
         c.GridViewOdemePlan.FocusedRowHandle = 1

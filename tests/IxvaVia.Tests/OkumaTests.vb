@@ -41,6 +41,11 @@ Public Class OkumaTests
         Assert.Equal("Onay - Fiyat", Hucre(c.GridView2, 1, "SATAKTACIKLAMA2"))
         Assert.Equal("Talep", Hucre(c.GridView2, 0, "SATAKTACIKLAMA2"))
         Assert.Equal("Onay", Gosterilen(c.grid_aktiviteler, 1, "SATAKTTIPI"))
+        Kopuk()
+        Dim kutu = MesajKutusu()
+        c.Getir(6)
+        Assert.True(kutu())
+        Assert.Equal(0, c.GridView2.DataRowCount)
         c.Getir(0)
         Assert.Equal(0, c.GridView2.DataRowCount)
     End Sub
@@ -99,22 +104,30 @@ Public Class OkumaTests
     End Sub
 
     <Fact>
-    Public Sub MuhasebeAlt_Getir_ShowsNameAndBalance_ButtonsFollowTheName_AndEmptyCodeClears()
-        Sql("DELETE FROM MUHHESAP WHERE MUHKOD = '100.01'")
-        Sql("DELETE FROM MUHMIZDEGER WHERE MUHKOD = '100.01'")
-        Sql("INSERT INTO MUHHESAP(MUHKOD, MUHADI1) VALUES ('100.01', 'Kasa')")
+    Public Sub MuhasebeAlt_Getir_ShowsNameAndBalance_ButtonsFollowTheName_AndEmptyOrUnknownCodeClears()
+        Sql("DELETE FROM MUHHESAP WHERE MUHKOD IN ('100.01', '100.02')")
+        Sql("DELETE FROM MUHMIZDEGER WHERE MUHKOD IN ('100.01', '100.02')")
+        Sql("INSERT INTO MUHHESAP(MUHKOD, MUHADI1) VALUES ('100.01', 'Kasa'), ('100.02', 'Banka')")
         Sql("INSERT INTO MUHMIZDEGER(MUHKOD, MUHRAKTIP, MUHTAR, MUHACIKLAMA, MUHBORC, MUHALACAK) VALUES " &
             "('100.01', 1, '20261201', 'Açılış', 1000, 0), ('100.01', 1, '20261202', 'Satış', 500, 400), ('100.01', 2, '20261202', 'Başka', 99, 0)")
+        TekBaglanti()
         Dim c = Ac(New userMuhasebeAlt)
         c.Getir("100.01")
         Assert.Equal("Kasa", c.TextEdit3.Text)
         Assert.Equal(1100D, CDec(c.TextEdit1.EditValue))
         Assert.Equal("1,100.00", c.TextEdit1.Text)
         Assert.True(c.SimpleButton1.Enabled AndAlso c.SimpleButton2.Enabled AndAlso c.SimpleButton3.Enabled)
-        c.Getir("")
-        Assert.Equal("", c.TextEdit3.Text)
+        Assert.True(BaglantiBos())
+        c.Getir("100.02")
+        Assert.Equal("Banka", c.TextEdit3.Text)
         Assert.Equal(0D, CDec(c.TextEdit1.EditValue))
-        Assert.False(c.SimpleButton1.Enabled OrElse c.SimpleButton2.Enabled OrElse c.SimpleButton3.Enabled)
+        For Each kod In {"", "100.99"}
+            c.Getir("100.01")
+            c.Getir(kod)
+            Assert.Equal("", c.TextEdit3.Text)
+            Assert.Equal(0D, CDec(c.TextEdit1.EditValue))
+            Assert.False(c.SimpleButton1.Enabled OrElse c.SimpleButton2.Enabled OrElse c.SimpleButton3.Enabled)
+        Next
         Assert.True(c.SimpleButton4.Enabled)
     End Sub
 
@@ -170,6 +183,8 @@ Public Class OkumaTests
         Giris(yetkiKod:="G1")
         c = Ac(New userStokHareket)
         Assert.True(c.colSTKHARFIYAT.Visible)
+        Kopuk()
+        Assert.False(New userStokHareket().colSTKHARFIYAT.Visible)
         Dim gonderen As Object = Nothing
         AddHandler c.GridDoubleClick, Sub(s, e) gonderen = s
         CiftTikla(c.GridControl1)

@@ -23,6 +23,28 @@ Public Module Ortam
         Islemler.ApplicationName = "IxvaVia Test"
     End Sub
 
+    ''' <summary>Logs in on a pool of one connection of its own, so one the code leaves open makes the next Open fail.</summary>
+    Public Sub TekBaglanti()
+        Islemler.Command = New SqlCommand("", New SqlConnection(BaglantiCumlesi & ";Max Pool Size=1;Connect Timeout=2;Application Name=" & Guid.NewGuid.ToString))
+    End Sub
+
+    ''' <summary>Whether the login's pool still has its connection free.</summary>
+    Public Function BaglantiBos() As Boolean
+        Using cn As New SqlConnection(Islemler.Command.Connection.ConnectionString)
+            Try
+                cn.Open()
+            Catch ex As InvalidOperationException
+                Return False
+            End Try
+        End Using
+        Return True
+    End Function
+
+    ''' <summary>Logs in on a server that does not answer, as when the database is down.</summary>
+    Public Sub Kopuk()
+        Islemler.Command = New SqlCommand("", New SqlConnection(New SqlConnectionStringBuilder(BaglantiCumlesi) With {.DataSource = "127.0.0.1,1", .ConnectTimeout = 1}.ConnectionString))
+    End Sub
+
     ''' <summary>Shows the control filling a new form.</summary>
     Public Function Goster(kontrol As Control) As Form
         Dim form As New Form With {.Size = New Size(1000, 600)}
