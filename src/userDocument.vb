@@ -208,6 +208,7 @@ Partial Public Class userDocument
         End Try
     End Sub
 
+    ' Dosya yükleme durumu kontrolü için değişken
     Dim _dosyaYuklemeDevamEdiyor As Boolean = False
     Public Sub FolderList(ByVal FolderPath As String)
         Try

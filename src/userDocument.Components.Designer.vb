@@ -11,6 +11,4 @@ Partial Public Class userDocument
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
-
-    ' Dosya yükleme durumu kontrolü için değişken
 End Class
