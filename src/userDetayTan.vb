@@ -29,7 +29,6 @@ Public Class userDetayTan
         Try
             If e.Info.IsRowIndicator And e.RowHandle >= 0 Then
                 e.Info.DisplayText = GridViewDetay.GetRowCellValue(e.RowHandle, "ACIKKOD").ToString
-                Dim kontrol As Boolean = False
                 e.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
             End If
         Catch ex As Exception

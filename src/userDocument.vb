@@ -122,17 +122,17 @@ Partial Public Class userDocument
             ' unchanged. An empty Tag counts as unset.
             If SimpleButton1.Tag IsNot Nothing Then
                 If SimpleButton1.Tag.ToString = "" Then
-                    SimpleButton1.Tag = Fpath.ToString
+                    SimpleButton1.Tag = Fpath
                 Else
                 End If
             Else
-                SimpleButton1.Tag = Fpath.ToString
+                SimpleButton1.Tag = Fpath
             End If
 
             Dt.Rows.Clear()
             Path = Fpath
             txtPath.Text = Path
-            GridControl1.DataSource = (Dt)
+            GridControl1.DataSource = Dt
             TumunuListele()
         Catch ex As Exception
             ' The watcher stops following the folder shown before; the next listing starts it again.
@@ -153,7 +153,7 @@ Partial Public Class userDocument
         ' by full path with the default string comparer.
         FileList(Path)
 
-        GridControl1.DataSource = (Dt)
+        GridControl1.DataSource = Dt
         ' The watcher is repointed on every listing, so it only follows the directory shown last.
         FileSystemWatcher1.Path = Path
         FileSystemWatcher1.EnableRaisingEvents = True
@@ -212,7 +212,6 @@ Partial Public Class userDocument
     Dim _dosyaYuklemeDevamEdiyor As Boolean = False
     Public Sub FolderList(ByVal FolderPath As String)
         Try
-            Dim DIO As New IOFolder
             ' If the folder cannot be read, no folders are listed. A folder that goes while the
             ' listing runs is left out, and the others are still listed.
             For Each foundFile As String In Directory.GetDirectories(FolderPath, "*", SearchOption.TopDirectoryOnly).OrderBy(Function(file) file)

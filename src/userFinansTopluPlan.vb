@@ -126,7 +126,6 @@ Public Class userFinansTopluPlan
             fodenentutar = 0
 
             ' Bağlantıyı aç
-            Dim bagla As Integer = 0
             cn = New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
             If cn.State = ConnectionState.Open Then cn.Close()
             cn.Open()
@@ -138,13 +137,12 @@ Public Class userFinansTopluPlan
             cmd.Transaction = tran
 
             ' Eski kayıtları sil
-            Dim id1 As Integer = If(kaynakrefno = Nothing, 0, kaynakrefno)
             ' When the source id is 0, nothing is deleted and the new rows are added next to
             ' whatever is already stored under FINPLNKAYNAKID 0.
-            If id1 <> 0 Then
+            If kaynakrefno <> 0 Then
                 cmd.CommandText = "DELETE FROM " & ObredexCommon.Islemler.SirketName & "..FINPLN WHERE FINPLNKAYNAKID=@kaynakid AND FINPLNKAYNAK=@kaynakmodul"
                 cmd.Parameters.Clear()
-                cmd.Parameters.AddWithValue("@kaynakid", id1)
+                cmd.Parameters.AddWithValue("@kaynakid", kaynakrefno)
                 cmd.Parameters.AddWithValue("@kaynakmodul", kaynakmodul)
                 cmd.ExecuteNonQuery()
             End If
@@ -185,10 +183,10 @@ Public Class userFinansTopluPlan
             )"
 
                     cmd.Parameters.Clear()
-                    ' Only the first inserted row gets 0 here; every later one gets id1. The
-                    ' counter i counts inserted rows, not grid rows. With id1 = 42 and three rows
-                    ' that have a due date, the values are 0, 42, 42.
-                    cmd.Parameters.AddWithValue("@topid", If(i > 0, id1, 0))
+                    ' Only the first inserted row gets 0 here; every later one gets kaynakrefno.
+                    ' The counter i counts inserted rows, not grid rows. With kaynakrefno 42 and
+                    ' three rows that have a due date, the values are 0, 42, 42.
+                    cmd.Parameters.AddWithValue("@topid", If(i > 0, kaynakrefno, 0))
                     cmd.Parameters.AddWithValue("@firma", 0)
                     cmd.Parameters.AddWithValue("@tar", ftarih)
                     cmd.Parameters.AddWithValue("@kategori", fkategori)
@@ -291,7 +289,6 @@ Public Class userFinansTopluPlan
                                ByVal e As RowIndicatorCustomDrawEventArgs) _
                            Handles GridViewFinansOdemePlan.CustomDrawRowIndicator
         Try
-            Dim vw As GridView = CType(sender, GridView)
             ' Only data rows get a number. Other rows, such as the new-item row, have negative
             ' handles.
             If e.Info.IsRowIndicator And e.RowHandle >= 0 Then

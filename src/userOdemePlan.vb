@@ -78,11 +78,9 @@ Public Class userOdemePlan
                 .Focus()
             End With
             Try
-                Dim sayac As Integer = 0
                 command.CommandText = "DELETE FROM " & SirketName & "..TODEMEPLAN WHERE ODEKAYNAKREFNO ='" & _refno & "'AND " & " ODEMODUL='" & _modul & "'"
                 command.ExecuteNonQuery()
                 For x As Integer = 0 To GridViewOdemePlan.DataRowCount - 1
-                    sayac = sayac + 1
                     ' Rows with a blank payment type are skipped, including the empty rows added
                     ' by Doldur.
                     If GridViewOdemePlan.GetRowCellValue(x, "ODETIP").ToString().Trim() <> "" Then

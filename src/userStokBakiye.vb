@@ -13,7 +13,7 @@ Public Class userStokBakiye
     End Sub
     Private Function GetData(Kod As String) As DataTable
         Try
-            Return GetData(Kod, Islemler.SirketName.ToString)
+            Return GetData(Kod, Islemler.SirketName)
         Catch ex As Exception
             Throw ex
         End Try

@@ -122,8 +122,7 @@ Public Class userStokHareket
     Public Sub BaslikGetir()
         Try
 
-            Dim command = Islemler.Command
-            Dim cls As New Obredex.Data.Eta.Titles(command, Obredex.Enums.Moduller.QUT)
+            Dim cls As New Obredex.Data.Eta.Titles(Islemler.Command, Obredex.Enums.Moduller.QUT)
 
             ' These titles replace the captions of the fiş özel kod columns.
             With cls.Islem(Obredex.Data.Eta.Titles.Type.OzelKod)

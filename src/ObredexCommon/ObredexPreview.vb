@@ -46,8 +46,4 @@ Namespace Global.ObredexResources
         End Function
     End Class
 
-    ''' <summary>Folder counterpart of IO; userDocument creates it before listing folders.</summary>
-    Public Class IOFolder
-    End Class
-
 End Namespace
