@@ -119,7 +119,7 @@ Public Class userFinansTopluPlan
             ' reaches the data source before the loop reads it.
             GridViewFinansOdemePlan.FocusedRowHandle = -1
 
-            Dim fncIhracat As New ObredexCommon.Obredex.Convert
+            Dim cvt As New ObredexCommon.Obredex.Convert
             Dim i As Integer = 0
             Dim ftutar, fodenentutar As Decimal
             ftutar = 0
@@ -197,11 +197,11 @@ Public Class userFinansTopluPlan
                     cmd.Parameters.AddWithValue("@odemesekli", "")
                     cmd.Parameters.AddWithValue("@vadetar", fvadetar)
                     cmd.Parameters.AddWithValue("@aciklama", faciklama)
-                    cmd.Parameters.AddWithValue("@tutar", fncIhracat.DecimalToSting(CStr(ftutar)))
+                    cmd.Parameters.AddWithValue("@tutar", cvt.DecimalToSting(CStr(ftutar)))
                     cmd.Parameters.AddWithValue("@dovkod", fdovizkod)
                     cmd.Parameters.AddWithValue("@dovtur", fdovizturu)
                     cmd.Parameters.AddWithValue("@odemetar", fodemetar)
-                    cmd.Parameters.AddWithValue("@odenentutar", fncIhracat.DecimalToSting(CStr(fodenentutar)))
+                    cmd.Parameters.AddWithValue("@odenentutar", cvt.DecimalToSting(CStr(fodenentutar)))
                     ' The row is flagged as paid only when the two amounts are exactly equal. With
                     ' 100 and 100 it is 1, and with 100 and 60 it is 0. A row with a due date but
                     ' both amounts empty also gets 1, because both become 0.

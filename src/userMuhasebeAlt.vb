@@ -81,17 +81,17 @@ Public Class userMuhasebeAlt
 
 
         Try
-            Dim Kapat As Boolean = False
+            Dim Etkin As Boolean = False
             If TextEdit3.Text = "" Then
-                Kapat = False
+                Etkin = False
             Else
-                Kapat = True
+                Etkin = True
             End If
 
 
-            SimpleButton1.Enabled = Kapat
-            SimpleButton2.Enabled = Kapat
-            SimpleButton3.Enabled = Kapat
+            SimpleButton1.Enabled = Etkin
+            SimpleButton2.Enabled = Etkin
+            SimpleButton3.Enabled = Etkin
         Catch ex As Exception
 
         End Try

@@ -16,7 +16,7 @@ Imports ObredexCommon.Islemler
 Public Class userOdemePlan
     Dim msg As New Editors.Messages
     Dim bekle As Boolean = False
-    Dim con As New Convert
+    Dim cvt As New Convert
 
     Public Sub New()
 
@@ -92,9 +92,9 @@ Public Class userOdemePlan
                        & "@ODEACIKLAMA) SELECT SCOPE_IDENTITY()"
                         command.Parameters.AddWithValue("@ODETIP", GridViewOdemePlan.GetRowCellValue(x, "ODETIP").ToString().Trim())
                         ' A blank amount is stored as 0.
-                        command.Parameters.AddWithValue("@ODETUTAR", If(GridViewOdemePlan.GetRowCellValue(x, "ODETUTAR").ToString().Trim() = "", "0", con.DecimalToSting(GridViewOdemePlan.GetRowCellValue(x, "ODETUTAR").ToString().Trim())))
+                        command.Parameters.AddWithValue("@ODETUTAR", If(GridViewOdemePlan.GetRowCellValue(x, "ODETUTAR").ToString().Trim() = "", "0", cvt.DecimalToSting(GridViewOdemePlan.GetRowCellValue(x, "ODETUTAR").ToString().Trim())))
                         command.Parameters.AddWithValue("@ODEDOVKOD", GridViewOdemePlan.GetRowCellValue(x, "ODEDOVKOD").ToString().Trim())
-                        command.Parameters.AddWithValue("@ODEVADETAR", If(GridViewOdemePlan.GetRowCellValue(x, "ODEVADETAR").ToString() = "", "", con.DateToSting(GridViewOdemePlan.GetRowCellValue(x, "ODEVADETAR"))))
+                        command.Parameters.AddWithValue("@ODEVADETAR", If(GridViewOdemePlan.GetRowCellValue(x, "ODEVADETAR").ToString() = "", "", cvt.DateToSting(GridViewOdemePlan.GetRowCellValue(x, "ODEVADETAR"))))
                         command.Parameters.AddWithValue("@ODEACIKLAMA", GridViewOdemePlan.GetRowCellValue(x, "ODEACIKLAMA").ToString().Trim())
 
                         command.ExecuteNonQuery()

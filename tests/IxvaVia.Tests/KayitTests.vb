@@ -4,7 +4,7 @@ Imports ObredexCommon.Obredex.Enums
 Imports ObredexForms
 Imports ObredexMuhasebeForms
 
-''' <summary>The jobs that save, the dialogs the controls open, and per-user grid layouts.</summary>
+''' <summary>The controls that save, the dialogs the controls open, and per-user grid layouts.</summary>
 Public Class KayitTests
     Inherits FormluTest
 

@@ -1,7 +1,7 @@
 Imports ObredexCommon
 Imports ObredexCommon.Obredex.Enums
 
-''' <summary>The jobs that read the company database, through the SQL Server stand-in.</summary>
+''' <summary>The controls that read the company database, through the SQL Server stand-in.</summary>
 Public Class OkumaTests
     Inherits FormluTest
 
